@@ -52,15 +52,10 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
-    Public Sub DefaultFillsBoxesAndLeavesFile()
+    Public Sub PresetsFillBoxesAndLeaveFile()
         OpenForm(True).DefaultToolStripMenuItem.PerformClick()
         Assert.Equal({"3", "2", "1", "2", "1", "15000", "16500", "0.6", "12", "1", "1", "512", "1.000000"}, BoxValues(Form))
-        Assert.Equal(FileText(FileValues), File.ReadAllText(FilePath))
-    End Sub
-
-    <Fact>
-    Public Sub LowestFillsBoxesAndLeavesFile()
-        OpenForm(True).LowestToolStripMenuItem.PerformClick()
+        Form.LowestToolStripMenuItem.PerformClick()
         Assert.Equal({"0", "1", "0", "4", "1", "1", "1", "0.35", "0", "0", "0", "128", "0.700000"}, BoxValues(Form))
         Assert.Equal(FileText(FileValues), File.ReadAllText(FilePath))
     End Sub
