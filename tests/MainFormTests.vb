@@ -63,7 +63,9 @@ Public Class MainFormTests
     <Fact>
     Public Sub OutputRewritesOnlyTheSettingLinesAndRepeats()
         OpenForm(True).tbmat_picmip.Text = "3"
-        Dim expected = FileText(FileValues).Replace(vbTab & """setting.mat_picmip""" & vbTab & vbTab & """8""", vbTab & """setting.mat_picmip""" & vbTab & vbTab & """3""")
+        Dim values = FileValues.ToArray()
+        values(3) = "3"
+        Dim expected = FileText(values)
         Form.btnOutput.PerformClick()
         Assert.Equal(expected, Form.tbOutput.Text)
         Form.btnOutput.PerformClick()
