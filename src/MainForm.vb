@@ -224,7 +224,7 @@ Public Class MainForm
     Private Sub MainForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' FilePath stays "" when the folder or file is absent. Then no boxes are filled, and
-        ' btnSave_Click reports the file as not found.
+        ' btnOutput_Click and btnSave_Click report the file as not found.
         If My.Computer.FileSystem.DirectoryExists(sDir) Then
             FilePath = (DirSearchFile(sDir, FileName))
 
@@ -293,6 +293,10 @@ Public Class MainForm
     ''' </summary>
     Private Sub btnOutput_Click(sender As Object, e As EventArgs) Handles btnOutput.Click
 
+        If FilePath = "" Then
+            MsgBox(FileName & " not found.")
+            Exit Sub
+        End If
         SaveScopeTB(txtFileData, cl_particle_fallback_baseO, tbcl_particle_fallback_base, cl_particle_fallback_baseO.FindString, vbLf)
         SaveScopeTB(txtFileData, cl_particle_fallback_multiplierO, tbcl_particle_fallback_multiplier, cl_particle_fallback_multiplierO.FindString, vbLf)
         SaveScopeTB(txtFileData, mat_forceanisoO, tbmat_forceaniso, mat_forceanisoO.FindString, vbLf)

@@ -73,6 +73,22 @@ Public Class MainFormTests
         Assert.Equal("STATUS: Settings outputted.", Form.lblStatus.Text)
     End Sub
 
+    ' The closer ticks only inside the message box's own loop, and closes each form but MainForm.
+    <Fact>
+    Public Sub OutputWithoutFileSaysNotFound()
+        OpenForm(False)
+        Dim boxes As New List(Of System.Windows.Forms.Form)
+        Dim closer As New System.Windows.Forms.Timer With {.Interval = 200, .Enabled = True}
+        AddHandler closer.Tick, Sub()
+                                    boxes.AddRange(System.Windows.Forms.Application.OpenForms.Cast(Of System.Windows.Forms.Form)().Where(Function(f) f IsNot Form).ToList())
+                                    boxes.ForEach(Sub(box) box.Close())
+                                End Sub
+        Form.btnOutput.PerformClick()
+        closer.Dispose()
+        Assert.Single(boxes)
+        Assert.Equal("", Form.tbOutput.Text)
+    End Sub
+
     ' The second round finds the file read-only from the first Save.
     <Fact>
     Public Sub SaveWritesOutputAndKeepsFileReadOnly()
