@@ -80,8 +80,10 @@ Public Class MainFormTests
         Dim boxes As New List(Of System.Windows.Forms.Form)
         Dim closer As New System.Windows.Forms.Timer With {.Interval = 200, .Enabled = True}
         AddHandler closer.Tick, Sub()
-                                    boxes.AddRange(System.Windows.Forms.Application.OpenForms.Cast(Of System.Windows.Forms.Form)().Where(Function(f) f IsNot Form).ToList())
-                                    boxes.ForEach(Sub(box) box.Close())
+                                    For Each box In System.Windows.Forms.Application.OpenForms.Cast(Of System.Windows.Forms.Form)().Where(Function(f) f IsNot Form).ToList()
+                                        boxes.Add(box)
+                                        box.Close()
+                                    Next
                                 End Sub
         Form.btnOutput.PerformClick()
         closer.Dispose()
