@@ -77,7 +77,7 @@ Public Class MainForm
     ''' Reads the whole file into txtFileData for "txt" or into cfgFileData for "cfg". Any other
     ''' fileString reads nothing. A missing file shows a message and leaves both fields unchanged.
     ''' </summary>
-    Public Function OpenFile(FilePath As String, fileString As String)
+    Public Sub OpenFile(FilePath As String, fileString As String)
 
         If (CheckFileExists(FilePath)) Then
             If fileString = "txt" Then
@@ -97,7 +97,7 @@ Public Class MainForm
             MsgBox(FilePath & " file does not exist!")
         End If
 
-    End Function
+    End Sub
     ''' <summary>
     ''' Dir returns "" when nothing matches FilePath, so "" means the file is missing.
     ''' </summary>
@@ -116,19 +116,19 @@ Public Class MainForm
     ''' <summary>
     ''' Setting IsReadOnly on FileInfo changes the attribute on disk at once.
     ''' </summary>
-    Public Function removereadonly(FilePath As String)
+    Public Sub removereadonly(FilePath As String)
         Dim FileInfo = My.Computer.FileSystem.GetFileInfo(FilePath)
         FileInfo.IsReadOnly = False
         FileInfo.Attributes = FileInfo.Attributes
-    End Function
+    End Sub
 
-    Public Function addreadonly(FilePath As String)
+    Public Sub addreadonly(FilePath As String)
 
         Dim FileInfo = My.Computer.FileSystem.GetFileInfo(FilePath)
         FileInfo.IsReadOnly = True
         FileInfo.Attributes = FileInfo.Attributes
 
-    End Function
+    End Sub
     ''' <summary>
     ''' For a line made of a tab, "setting.mat_picmip", two tabs and "2", ending in vbLf, the call
     ''' with mat_picmipO.FindString and vbLf returns "2" with its quotes, three characters.
@@ -149,7 +149,7 @@ Public Class MainForm
         Return stringQuote.Replace("""", "")
 
     End Function
-    Public Function RemoveQuotesList()
+    Public Sub RemoveQuotesList()
 
         cl_particle_fallback_baseO.Store = RemoveQuotes(cl_particle_fallback_baseO.Store)
         cl_particle_fallback_multiplierO.Store = RemoveQuotes(cl_particle_fallback_multiplierO.Store)
@@ -165,8 +165,8 @@ Public Class MainForm
         csm_cascade_resO.Store = RemoveQuotes(csm_cascade_resO.Store)
         fadeDistScaleO.Store = RemoveQuotes(fadeDistScaleO.Store)
 
-    End Function
-    Public Function LoadStore()
+    End Sub
+    Public Sub LoadStore()
 
         tbcl_particle_fallback_base.Text = cl_particle_fallback_baseO.Store
         tbcl_particle_fallback_multiplier.Text = cl_particle_fallback_multiplierO.Store
@@ -182,11 +182,11 @@ Public Class MainForm
         tbcsm_cascade_res.Text = csm_cascade_resO.Store
         tbfadeDistScale.Text = fadeDistScaleO.Store
 
-    End Function
+    End Sub
     ''' <summary>
     ''' Only fills the boxes, as LoadLowest does. The file changes only after Output and Save.
     ''' </summary>
-    Public Function LoadDefault()
+    Public Sub LoadDefault()
 
         tbcl_particle_fallback_base.Text = cl_particle_fallback_baseO.DefaultStore
         tbcl_particle_fallback_multiplier.Text = cl_particle_fallback_multiplierO.DefaultStore
@@ -202,8 +202,8 @@ Public Class MainForm
         tbcsm_cascade_res.Text = csm_cascade_resO.DefaultStore
         tbfadeDistScale.Text = fadeDistScaleO.DefaultStore
 
-    End Function
-    Public Function LoadLowest()
+    End Sub
+    Public Sub LoadLowest()
 
         tbcl_particle_fallback_base.Text = cl_particle_fallback_baseO.LowStore
         tbcl_particle_fallback_multiplier.Text = cl_particle_fallback_multiplierO.LowStore
@@ -219,7 +219,7 @@ Public Class MainForm
         tbcsm_cascade_res.Text = csm_cascade_resO.LowStore
         tbfadeDistScale.Text = fadeDistScaleO.LowStore
 
-    End Function
+    End Sub
 
     Private Sub MainForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -262,7 +262,7 @@ Public Class MainForm
     ''' findstring1 is absent, Substring(0, -1) throws, and that includes empty text when no file
     ''' was loaded.
     ''' </summary>
-    Public Function SaveScopeTB(ByRef filedata As String, a As ApexSetting, atb As TextBox, findstring1 As String, findstring2 As String)
+    Public Sub SaveScopeTB(ByRef filedata As String, a As ApexSetting, atb As TextBox, findstring1 As String, findstring2 As String)
 
         Dim startOfFile As String = filedata.Substring(0, filedata.IndexOf(findstring1))
         Dim endOfFile As String = filedata.Substring(filedata.IndexOf(findstring2, filedata.IndexOf(findstring1)))
@@ -273,7 +273,7 @@ Public Class MainForm
         txtFileDataNew = startOfFile & newLine & endOfFile
         txtFileData = txtFileDataNew
 
-    End Function
+    End Sub
 
     Private Sub DONATEToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DONATEToolStripMenuItem.Click
         Process.Start("https://tweaks.example/donate/")
