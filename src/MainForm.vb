@@ -226,26 +226,26 @@ Public Class MainForm
         ' FilePath stays "" when the folder or file is absent. Then no boxes are filled, and
         ' btnOutput_Click and btnSave_Click report the file as not found.
         If My.Computer.FileSystem.DirectoryExists(sDir) Then
-            FilePath = (DirSearchFile(sDir, FileName))
+            FilePath = DirSearchFile(sDir, FileName)
 
         End If
 
         If FilePath <> "" Then
             OpenFile(FilePath, "txt")
             ' All thirteen keys must be present in the file; see ReturnScope.
-            cl_particle_fallback_baseO.Store = (ReturnScope(txtFileData, cl_particle_fallback_baseO.FindString, vbLf))
-            cl_particle_fallback_multiplierO.Store = (ReturnScope(txtFileData, cl_particle_fallback_multiplierO.FindString, vbLf))
-            mat_forceanisoO.Store = (ReturnScope(txtFileData, mat_forceanisoO.FindString, vbLf))
-            mat_picmipO.Store = (ReturnScope(txtFileData, mat_picmipO.FindString, vbLf))
-            dvs_enableO.Store = (ReturnScope(txtFileData, dvs_enableO.FindString, vbLf))
-            dvs_gpuframetime_minO.Store = (ReturnScope(txtFileData, dvs_gpuframetime_minO.FindString, vbLf))
-            dvs_gpuframetime_maxO.Store = (ReturnScope(txtFileData, dvs_gpuframetime_maxO.FindString, vbLf))
-            r_lod_switch_scaleO.Store = (ReturnScope(txtFileData, r_lod_switch_scaleO.FindString, vbLf))
-            mat_antialias_modeO.Store = (ReturnScope(txtFileData, mat_antialias_modeO.FindString, vbLf))
-            csm_enabledO.Store = (ReturnScope(txtFileData, csm_enabledO.FindString, vbLf))
-            csm_coverageO.Store = (ReturnScope(txtFileData, csm_coverageO.FindString, vbLf))
-            csm_cascade_resO.Store = (ReturnScope(txtFileData, csm_cascade_resO.FindString, vbLf))
-            fadeDistScaleO.Store = (ReturnScope(txtFileData, fadeDistScaleO.FindString, vbLf))
+            cl_particle_fallback_baseO.Store = ReturnScope(txtFileData, cl_particle_fallback_baseO.FindString, vbLf)
+            cl_particle_fallback_multiplierO.Store = ReturnScope(txtFileData, cl_particle_fallback_multiplierO.FindString, vbLf)
+            mat_forceanisoO.Store = ReturnScope(txtFileData, mat_forceanisoO.FindString, vbLf)
+            mat_picmipO.Store = ReturnScope(txtFileData, mat_picmipO.FindString, vbLf)
+            dvs_enableO.Store = ReturnScope(txtFileData, dvs_enableO.FindString, vbLf)
+            dvs_gpuframetime_minO.Store = ReturnScope(txtFileData, dvs_gpuframetime_minO.FindString, vbLf)
+            dvs_gpuframetime_maxO.Store = ReturnScope(txtFileData, dvs_gpuframetime_maxO.FindString, vbLf)
+            r_lod_switch_scaleO.Store = ReturnScope(txtFileData, r_lod_switch_scaleO.FindString, vbLf)
+            mat_antialias_modeO.Store = ReturnScope(txtFileData, mat_antialias_modeO.FindString, vbLf)
+            csm_enabledO.Store = ReturnScope(txtFileData, csm_enabledO.FindString, vbLf)
+            csm_coverageO.Store = ReturnScope(txtFileData, csm_coverageO.FindString, vbLf)
+            csm_cascade_resO.Store = ReturnScope(txtFileData, csm_cascade_resO.FindString, vbLf)
+            fadeDistScaleO.Store = ReturnScope(txtFileData, fadeDistScaleO.FindString, vbLf)
 
             ' Quotes come off only after all thirteen reads, so the boxes show bare values.
             ' SaveScopeTB puts the quotes back when writing.
