@@ -103,15 +103,7 @@ Public Class MainForm
     ''' </summary>
     Public Function CheckFileExists(FilePath As String)
 
-        Dim ChkFile As String = ""
-        Dim fileExists As Boolean = False
-        ChkFile = Dir(FilePath, vbNormal)
-        If ChkFile = "" Then
-            fileExists = False
-        Else
-            fileExists = True
-        End If
-        Return fileExists
+        Return Dir(FilePath, vbNormal) <> ""
     End Function
     ''' <summary>
     ''' Setting IsReadOnly on FileInfo changes the attribute on disk at once.
@@ -134,14 +126,11 @@ Public Class MainForm
     ''' with mat_picmipO.FindString and vbLf returns "2" with its quotes, three characters.
     ''' </summary>
     Public Function ReturnScope(filedata As String, findstring1 As String, findstring2 As String)
-        Dim extractFD As String = ""
 
         ' Takes the text after the first findstring1 up to the next findstring2 found from that
         ' point. Each FindString must occur in the text. Otherwise IndexOf gives -1, and
         ' String.IndexOf throws on a start index of -1.
-        extractFD = filedata.Substring(filedata.IndexOf(findstring1) + findstring1.Length, (filedata.IndexOf(findstring2, filedata.IndexOf(findstring1)) - (filedata.IndexOf(findstring1) + findstring1.Length)))
-
-        Return extractFD
+        Return filedata.Substring(filedata.IndexOf(findstring1) + findstring1.Length, (filedata.IndexOf(findstring2, filedata.IndexOf(findstring1)) - (filedata.IndexOf(findstring1) + findstring1.Length)))
     End Function
 
     Public Function RemoveQuotes(stringQuote As String)
