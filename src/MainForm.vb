@@ -251,15 +251,15 @@ Public Class MainForm
     ''' findstring1 is absent, Substring(0, -1) throws, and that includes empty text when no file
     ''' was loaded.
     ''' </summary>
-    Public Sub SaveScopeTB(ByRef filedata As String, a As ApexSetting, atb As TextBox, findstring1 As String, findstring2 As String)
+    Public Sub SaveScopeTB(ByRef filedata As String, setting As ApexSetting, settingTextBox As TextBox, findstring1 As String, findstring2 As String)
 
         Dim startOfFile As String = filedata.Substring(0, filedata.IndexOf(findstring1))
         Dim endOfFile As String = filedata.Substring(filedata.IndexOf(findstring2, filedata.IndexOf(findstring1)))
 
-        Dim newLine As String = a.FindString & """" & atb.Text & """"
+        Dim settingLine As String = setting.FindString & """" & settingTextBox.Text & """"
         ' The result goes back into txtFileData, so each call in btnOutput_Click works on the text
         ' left by the one before.
-        txtFileDataNew = startOfFile & newLine & endOfFile
+        txtFileDataNew = startOfFile & settingLine & endOfFile
         txtFileData = txtFileDataNew
 
     End Sub
