@@ -75,17 +75,17 @@ Public Class MainForm
     End Function
     ''' <summary>
     ''' Reads the whole file into txtFileData for "txt" or into cfgFileData for "cfg". Any other
-    ''' fileString reads nothing. A missing file shows a message and leaves both fields unchanged.
+    ''' fileType reads nothing. A missing file shows a message and leaves both fields unchanged.
     ''' </summary>
-    Public Sub OpenFile(FilePath As String, fileString As String)
+    Public Sub OpenFile(FilePath As String, fileType As String)
 
         If (CheckFileExists(FilePath)) Then
-            If fileString = "txt" Then
+            If fileType = "txt" Then
                 Dim objReader As System.IO.StreamReader
                 objReader = New System.IO.StreamReader(FilePath)
                 txtFileData = objReader.ReadToEnd()
                 objReader.Close()
-            ElseIf fileString = "cfg" Then
+            ElseIf fileType = "cfg" Then
                 Dim objReader As System.IO.StreamReader
                 objReader = New System.IO.StreamReader(FilePath)
                 cfgFileData = objReader.ReadToEnd()
